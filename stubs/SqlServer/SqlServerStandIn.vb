@@ -62,7 +62,7 @@ Public Class SqlServerStandIn
                     Select Case type
                         Case &H12 : WritePreLoginResponse(w)
                         Case &H10 : WriteLoginResponse(w)
-                        Case &H1 : Respond(w, Sub(o) WriteResults(o, _engine.Execute(Encoding.Unicode.GetString(message, HeadersLength(message), message.Length - HeadersLength(message)), New Dictionary(Of String, Object)), &HFD), &HFD)
+                        Case &H1 : Respond(w, Sub(o) RunBatch(o, message), &HFD)
                         Case &H3 : Respond(w, Sub(o) RunRpc(o, message), &HFE)
                         Case Else : Respond(w, Sub(o) Throw New NotSupportedException($"TDS message type {type} is not supported."), &HFD)
                     End Select
@@ -163,6 +163,12 @@ Public Class SqlServerStandIn
 
     Private Shared Sub WriteDone(w As BinaryWriter, token As Byte, status As Integer, command As Integer, count As Long)
         w.Write(token) : w.Write(CUShort(status)) : w.Write(CUShort(command)) : w.Write(count)
+    End Sub
+
+    ''' <summary>Runs a SQL batch: its text follows the ALL_HEADERS.</summary>
+    Private Sub RunBatch(w As BinaryWriter, message As Byte())
+        Dim start = HeadersLength(message)
+        WriteResults(w, _engine.Execute(Encoding.Unicode.GetString(message, start, message.Length - start), New Dictionary(Of String, Object)), &HFD)
     End Sub
 
     ''' <summary>Runs an RPC request: sp_executesql (by name or by its ID, 10) or a stored procedure.</summary>
