@@ -1,5 +1,4 @@
 Imports System.IO
-Imports SqlServerStandIn
 
 ''' <summary>
 ''' Starts the SQL Server stand-in on the port that App.config names, loaded with WIC.sql and TestData.sql,
