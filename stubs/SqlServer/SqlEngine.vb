@@ -27,12 +27,14 @@ Friend Class SqlEngine
     Private Shared ReadOnly NoDefault As New Object
     Private ReadOnly _connection As SqliteConnection
     Private ReadOnly _procedures As New Dictionary(Of String, KeyValuePair(Of List(Of KeyValuePair(Of String, Object)), String))(StringComparer.OrdinalIgnoreCase)
+    ''' <summary>The time the running statement started: getdate() and getutcdate() give it throughout the statement.</summary>
+    Private _statementTime As DateTimeOffset
 
     Public Sub New(database As String)
         _connection = New SqliteConnection("Data Source=" & database)
         _connection.Open()
-        _connection.CreateFunction("getdate", Function() DateTimeText(DateTime.Now))
-        _connection.CreateFunction("getutcdate", Function() DateTimeText(DateTime.UtcNow))
+        _connection.CreateFunction("getdate", Function() DateTimeText(_statementTime.LocalDateTime))
+        _connection.CreateFunction("getutcdate", Function() DateTimeText(_statementTime.UtcDateTime))
         _connection.CreateFunction(Of String, Object, Object)("convert", Function(type, value) ConvertValue(type, value, Nothing))
         _connection.CreateFunction(Of String, Object, Object, Object)("convert", Function(type, value, style) ConvertValue(type, value, style))
         _connection.CreateCollation("SQLDATE", AddressOf CompareDates)
@@ -94,6 +96,7 @@ Friend Class SqlEngine
 
     Private Function ExecuteStatement(statement As String, parameters As Dictionary(Of String, Object)) As StatementResult
         Dim result As New StatementResult With {.Verb = Regex.Match(statement, "^\w+").Value.ToUpperInvariant()}
+        _statementTime = DateTimeOffset.Now
         Using command = _connection.CreateCommand()
             command.CommandText = statement
             For Each p In parameters
