@@ -56,4 +56,14 @@ Public Class ActiveSessionTests
         row.Status = "I"
         Assert.Throws(Of DBConcurrencyException)(Sub() _adapter.Update(row))
     End Sub
+
+    <Fact>
+    Public Sub Update_OfANewRowWithoutPreventTimeoutIn_IsRefused()
+        Dim ds As New ActiveSessionDataset
+        Dim row = ds.ActiveSession.NewActiveSessionRow()
+        row.ID = Guid.NewGuid() : row.Status = "A" : row.StfP_ID = StaffId : row.Cln_ID = ClinicId
+        ds.ActiveSession.Rows.Add(row)
+
+        Assert.Throws(Of SqlClient.SqlException)(Sub() _adapter.Update(ds))
+    End Sub
 End Class

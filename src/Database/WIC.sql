@@ -1,5 +1,6 @@
 -- WIC: the tables and columns that the library's SQL names, with the types, lengths and
--- nullability of the typed datasets' columns, and the procedure usp_UpdateStaffPersonCache.
+-- nullability of the typed datasets' columns (for ActiveSession, of its adapter's parameters), and the
+-- procedure usp_UpdateStaffPersonCache.
 
 CREATE TABLE dbo.SystemParameter (
     Name varchar(50) NOT NULL,
@@ -146,22 +147,22 @@ CREATE TABLE dbo.UnitPermission (
 GO
 CREATE TABLE dbo.ActiveSession (
     ID uniqueidentifier NOT NULL PRIMARY KEY,
-    Status char(1) NULL,
-    StfP_ID uniqueidentifier NULL,
-    Cln_ID uniqueidentifier NULL,
-    InsertDt datetime NULL,
-    ModifyDt datetime NULL,
-    PreventTimeoutIn bit NULL
+    Status char(1) NOT NULL,
+    StfP_ID uniqueidentifier NOT NULL,
+    Cln_ID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyDt datetime NOT NULL,
+    PreventTimeoutIn bit NOT NULL
 )
 GO
 -- Marks the cached staff data of a clinic as changed: every StaffPerson linked to the clinic
--- through ClinicStaff gets CacheNr raised by one.
+-- through ClinicStaff gets CacheNr raised by one, from 255 (a tinyint's largest) back to 0.
 CREATE PROCEDURE dbo.usp_UpdateStaffPersonCache
     @LA_FFID int = NULL,
     @LA_GUID uniqueidentifier,
     @Clinic_FFID int = NULL,
     @Clinic_GUID uniqueidentifier
 AS
-    UPDATE dbo.StaffPerson SET CacheNr = CacheNr + 1
+    UPDATE dbo.StaffPerson SET CacheNr = (CacheNr + 1) % 256
     WHERE ID IN (SELECT StfP_ID FROM dbo.ClinicStaff WHERE Cln_ID = @Clinic_GUID)
 GO
