@@ -1832,12 +1832,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffClinics.IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffClinics.IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffClinics.IDColumn) = value
@@ -1848,12 +1843,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property LA_ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffClinics.LA_IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffClinics.LA_IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffClinics.LA_IDColumn) = value
@@ -1897,12 +1887,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property StfP_ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffClinics.StfP_IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffClinics.StfP_IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffClinics.StfP_IDColumn) = value
@@ -1928,12 +1913,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Cln_ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffClinics.Cln_IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffClinics.Cln_IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffClinics.Cln_IDColumn) = value
@@ -2188,12 +2168,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ClnStfp_ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffRoles.ClnStfp_IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffRoles.ClnStfp_IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffRoles.ClnStfp_IDColumn) = value
@@ -2204,12 +2179,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffRoles.IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffRoles.IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffRoles.IDColumn) = value
@@ -2220,12 +2190,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Role_ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffRoles.Role_IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffRoles.Role_IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffRoles.Role_IDColumn) = value
@@ -2274,12 +2239,7 @@ Partial Public Class LoginDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableStaffRoleUnitPermissions.IDColumn)
-                If (value Is Nothing) Then
-                    Return New Global.System.Guid()
-                Else
-                    Return CType(value,System.Guid)
-                End If
+                Return CType(Me(Me.tableStaffRoleUnitPermissions.IDColumn),System.Guid)
             End Get
             Set
                 Me(Me.tableStaffRoleUnitPermissions.IDColumn) = value
@@ -2291,12 +2251,7 @@ Partial Public Class LoginDataset
         Public Property Unit_ID() As System.Guid
             Get
                 Try 
-                    Dim value As Object = Me(Me.tableStaffRoleUnitPermissions.Unit_IDColumn)
-                    If (value Is Nothing) Then
-                        Return New Global.System.Guid()
-                    Else
-                        Return CType(value,System.Guid)
-                    End If
+                    Return CType(Me(Me.tableStaffRoleUnitPermissions.Unit_IDColumn),System.Guid)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unit_ID' in table 'StaffRoleUnitPermissions' is DBNull.", e)
                 End Try
@@ -2311,12 +2266,7 @@ Partial Public Class LoginDataset
         Public Property Role_ID() As System.Guid
             Get
                 Try 
-                    Dim value As Object = Me(Me.tableStaffRoleUnitPermissions.Role_IDColumn)
-                    If (value Is Nothing) Then
-                        Return New Global.System.Guid()
-                    Else
-                        Return CType(value,System.Guid)
-                    End If
+                    Return CType(Me(Me.tableStaffRoleUnitPermissions.Role_IDColumn),System.Guid)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Role_ID' in table 'StaffRoleUnitPermissions' is DBNull.", e)
                 End Try

@@ -1153,12 +1153,7 @@ Partial Public Class SecurityClinicDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableClinic.IDColumn)
-                If (value Is Nothing) Then
-                    Return System.Guid.Empty
-                Else
-                    Return CType(value,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableClinic.IDColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableClinic.IDColumn) = value
@@ -1169,12 +1164,7 @@ Partial Public Class SecurityClinicDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property LA_ID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableClinic.LA_IDColumn)
-                If (value Is Nothing) Then
-                    Return System.Guid.Empty
-                Else
-                    Return CType(value,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableClinic.LA_IDColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableClinic.LA_IDColumn) = value
@@ -1648,12 +1638,7 @@ Partial Public Class SecurityClinicDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property InsertStfpID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableClinic.InsertStfpIDColumn)
-                If (value Is Nothing) Then
-                    Return System.Guid.Empty
-                Else
-                    Return CType(value,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableClinic.InsertStfpIDColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableClinic.InsertStfpIDColumn) = value
@@ -1675,12 +1660,7 @@ Partial Public Class SecurityClinicDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ModifyStfpID() As System.Guid
             Get
-                Dim value As Object = Me(Me.tableClinic.ModifyStfpIDColumn)
-                If (value Is Nothing) Then
-                    Return System.Guid.Empty
-                Else
-                    Return CType(value,Global.System.Guid)
-                End If
+                Return CType(Me(Me.tableClinic.ModifyStfpIDColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableClinic.ModifyStfpIDColumn) = value
@@ -1703,12 +1683,7 @@ Partial Public Class SecurityClinicDataset
         Public Property NDTLastSyncDate() As System.DateTimeOffset
             Get
                 Try 
-                    Dim value As Object = Me(Me.tableClinic.NDTLastSyncDateColumn)
-                    If (value Is Nothing) Then
-                        Return CType(Nothing, Global.System.DateTimeOffset)
-                    Else
-                        Return CType(value,Global.System.DateTimeOffset)
-                    End If
+                    Return CType(Me(Me.tableClinic.NDTLastSyncDateColumn),Global.System.DateTimeOffset)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NDTLastSyncDate' in table 'Clinic' is DBNull.", e)
                 End Try
@@ -1722,12 +1697,7 @@ Partial Public Class SecurityClinicDataset
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property StatusEffectiveDt() As System.DateTimeOffset
             Get
-                Dim value As Object = Me(Me.tableClinic.StatusEffectiveDtColumn)
-                If (value Is Nothing) Then
-                    Return CType(Nothing, Global.System.DateTimeOffset)
-                Else
-                    Return CType(value,Global.System.DateTimeOffset)
-                End If
+                Return CType(Me(Me.tableClinic.StatusEffectiveDtColumn),Global.System.DateTimeOffset)
             End Get
             Set
                 Me(Me.tableClinic.StatusEffectiveDtColumn) = value
@@ -1739,12 +1709,7 @@ Partial Public Class SecurityClinicDataset
         Public Property StatusEndDt() As System.DateTimeOffset
             Get
                 Try 
-                    Dim value As Object = Me(Me.tableClinic.StatusEndDtColumn)
-                    If (value Is Nothing) Then
-                        Return CType(Nothing, Global.System.DateTimeOffset)
-                    Else
-                        Return CType(value,Global.System.DateTimeOffset)
-                    End If
+                    Return CType(Me(Me.tableClinic.StatusEndDtColumn),Global.System.DateTimeOffset)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'StatusEndDt' in table 'Clinic' is DBNull.", e)
                 End Try
